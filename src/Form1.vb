@@ -49,12 +49,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Captures the confirmed symbols and opens the board. This button stays enabled after a game
-    ''' ends, so pressing it again starts the next round.
+    ''' Captures the confirmed symbols, clears the board and opens it. This button stays enabled,
+    ''' so pressing it again, after a game or during one, starts a new round.
     ''' </summary>
     Private Sub btniniciar_Click(sender As Object, e As EventArgs) Handles btniniciar.Click
         joga1 = J1.Text
         joga2 = J2.Text
+        limpar()
         habilitar()
     End Sub
 
@@ -184,9 +185,11 @@ Public Class Form1
 
     ''' <summary>
     ''' Making J1 and J2 read-only keeps the symbols that verificar compares against equal to the
-    ''' ones Iniciar captured.
+    ''' ones Iniciar captured. An empty or shared symbol is not confirmed, since verificar would
+    ''' then find lines of blank cells or of both players' marks.
     ''' </summary>
     Private Sub btnConfirmar_Click(sender As Object, e As EventArgs) Handles btnConfirmar.Click
+        If J1.Text = "" Or J2.Text = "" Or J1.Text = J2.Text Then Exit Sub
         btniniciar.Enabled = True
         btnlimpar.Enabled = True
         btnConfirmar.Enabled = False

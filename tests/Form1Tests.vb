@@ -76,11 +76,34 @@ Public Class Form1Tests
         Assert.False(Controle(Of Button)("btnConfirmar").Enabled)
     End Sub
 
+    <Theory>
+    <InlineData("", "O")>
+    <InlineData("X", "")>
+    <InlineData("X", "X")>
+    Sub Confirmar_recusa_simbolo_vazio_ou_repetido(simbolo1 As String, simbolo2 As String)
+        Controle(Of TextBox)("J1").Text = simbolo1
+        Controle(Of TextBox)("J2").Text = simbolo2
+        Controle(Of Button)("btnConfirmar").PerformClick()
+        Assert.False(Controle(Of TextBox)("J1").ReadOnly)
+        Assert.False(Controle(Of Button)("btniniciar").Enabled)
+    End Sub
+
     <Fact>
     Sub Iniciar_abre_o_tabuleiro()
         Confirmar()
         Iniciar()
         Assert.All(Casas(), Sub(c) Assert.True(c.Enabled))
+    End Sub
+
+    <Fact>
+    Sub Iniciar_durante_o_jogo_recomeca_com_o_tabuleiro_vazio()
+        Confirmar()
+        Iniciar()
+        Jogar("1 2")
+        Iniciar()
+        Assert.All(Casas(), Sub(c) Assert.Equal("", c.Text))
+        Jogar("3")
+        Assert.Equal("X", Controle(Of Button)("btn3").Text)
     End Sub
 
     <Fact>
